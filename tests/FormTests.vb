@@ -15,4 +15,41 @@ Public Class FormTests
         End Try
     End Sub
 
+    <Fact>
+    Sub ManualExposureOpensAndCloses()
+        Dim form = Start()
+        Try
+            form.cmdouverture.PerformClick()
+            Assert.True(form.SerialPort1.IsOpen And form.SerialPort1.RtsEnable)
+            Assert.False(form.cmdouverture.Enabled)
+            Assert.True(form.cmdfermeture.Enabled)
+            Dim counts As New List(Of String) From {form.lbldecompte.Text}
+            WaitFor(Function()
+                        If counts.Last() <> form.lbldecompte.Text Then counts.Add(form.lbldecompte.Text)
+                        Return counts.Count = 3
+                    End Function)
+            Assert.Equal({"0", "1", "2"}, counts)
+            form.cmdfermeture.PerformClick()
+            Assert.False(form.SerialPort1.RtsEnable Or form.SerialPort1.IsOpen)
+            Assert.True(form.cmdouverture.Enabled)
+            Dim stopped = Now.AddSeconds(1.5)
+            WaitFor(Function() Now > stopped)
+            Assert.Equal("2", form.lbldecompte.Text)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub NoPortShowsErrorAndLeavesPortClosed()
+        Dim form = Start()
+        Try
+            form.cmbport.Items.Clear()
+            Assert.Equal("Erreur COM", CloseBox(AddressOf form.cmdouverture.PerformClick))
+            Assert.Equal("Erreur COM", CloseBox(AddressOf form.cmdGO.PerformClick))
+            Assert.False(form.SerialPort1.IsOpen)
+        Finally
+            form.Dispose()
+        End Try
+    End Sub
 End Class
