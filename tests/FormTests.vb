@@ -68,8 +68,8 @@ Public Class FormTests
             Assert.False(form.cmdGO.Enabled Or form.cmdouverture.Enabled Or form.cmdfermeture.Enabled)
             Dim steps As New List(Of String)
             WaitFor(Function()
-                        Dim now = form.lblencours.Text & "|" & form.lblreste.Text & "|" & form.SerialPort1.RtsEnable & "|" & form.chkc.Checked
-                        If steps.Count = 0 OrElse steps.Last() <> now Then steps.Add(now)
+                        Dim state = form.lblencours.Text & "|" & form.lblreste.Text & "|" & form.SerialPort1.RtsEnable & "|" & form.chkc.Checked
+                        If steps.Count = 0 OrElse steps.Last() <> state Then steps.Add(state)
                         Return form.lblencours.Text = "En attente"
                     End Function)
             Assert.Equal({"Série A|Reste 10 poses|True|False", "Série A|Reste 2 pose(s)|False|False",
