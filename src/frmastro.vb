@@ -114,6 +114,10 @@ Public Class frmastro
             cmdouverture.Enabled = False
             cmdfermeture.Enabled = False
             cmdGO.Enabled = False
+            ' A manual exposure may still hold the port open: it ends here, as in cmdfermeture.
+            Timer_manuel.Enabled = False
+            SerialPort1.RtsEnable = False
+            SerialPort1.Close()
             SerialPort1.PortName = cmbport.Text
             SerialPort1.Open()
             ' Raises RTS and starts the first series whose quantity and duration are both above
@@ -134,6 +138,8 @@ Public Class frmastro
                             DureeC.Value * qtC.Value + intervalle.Value * qtC.Value + _
                             DureeD.Value * qtD.Value + intervalle.Value * qtD.Value + _
                             DureeE.Value * qtE.Value + intervalle.Value * qtE.Value
+        ' Once series E has started, A to D are done or skipped, and only E is left.
+        If serie_E Then temps_estimation = DureeE.Value * qtE.Value + intervalle.Value * qtE.Value
         periode = DateInterval.Second
         lblheurefin.Text = "Heure estimée de la fin des poses =  " & FormatDateTime(DateAdd(periode, temps_estimation, Now), DateFormat.LongTime)
     End Sub
@@ -216,9 +222,9 @@ Public Class frmastro
             lblencours.Text = "Série D"
             chkd.Checked = True
         ElseIf qtE.Value > 0 And DureeE.Value > 0 And serie_E = False Then
-            ' Recomputes the end time from Now, counting every series again.
-            calcul_temps()
+            ' Recomputes the end time from Now, counting series E alone.
             serie_E = True
+            calcul_temps()
             compteur = qtE.Value
             duree = DureeE.Value
             decompte = duree

@@ -35,6 +35,13 @@ Public Class FormTests
             Dim stopped = Now.AddSeconds(1.5)
             WaitFor(Function() Now > stopped)
             Assert.Equal("2", form.lbldecompte.Text)
+            ' GO during a manual exposure ends it and starts the series on the same port.
+            form.cmdouverture.PerformClick()
+            form.qtA.Value = 1 : form.DureeA.Value = 1
+            form.cmdGO.PerformClick()
+            Assert.True(form.SerialPort1.IsOpen And form.SerialPort1.RtsEnable)
+            Assert.Equal("Série A", form.lblencours.Text)
+            Assert.False(form.Timer_manuel.Enabled)
         Finally
             form.Dispose()
         End Try
