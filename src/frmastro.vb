@@ -130,7 +130,6 @@ Public Class frmastro
 
     Private Sub calcul_temps()
         Dim temps_estimation As Integer
-        Dim periode As DateInterval
         ' The estimate is the sum over all series of (duration + interval) × quantity. For
         ' example, A = 5 × 30 s with a 10 s interval and the others at 0 gives 200 s after Now.
         temps_estimation = DureeA.Value * qtA.Value + intervalle.Value * qtA.Value + _
@@ -140,8 +139,7 @@ Public Class frmastro
                             DureeE.Value * qtE.Value + intervalle.Value * qtE.Value
         ' Once series E has started, A to D are done or skipped, and only E is left.
         If serie_E Then temps_estimation = DureeE.Value * qtE.Value + intervalle.Value * qtE.Value
-        periode = DateInterval.Second
-        lblheurefin.Text = "Heure estimée de la fin des poses =  " & FormatDateTime(DateAdd(periode, temps_estimation, Now), DateFormat.LongTime)
+        lblheurefin.Text = "Heure estimée de la fin des poses =  " & FormatDateTime(DateAdd(DateInterval.Second, temps_estimation, Now), DateFormat.LongTime)
     End Sub
 
     Private Sub Timer_auto_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer_auto.Tick
