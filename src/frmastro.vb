@@ -111,13 +111,11 @@ Public Class frmastro
         If cmbport.Items.Count <= 0 Then
             MsgBox("Attention, aucun port COM détecté !", MsgBoxStyle.Critical, "Erreur COM")
         Else
+            ' A manual exposure may still hold the port open: Fermeture ends it first.
+            cmdfermeture_Click(sender, e)
             cmdouverture.Enabled = False
             cmdfermeture.Enabled = False
             cmdGO.Enabled = False
-            ' A manual exposure may still hold the port open: it ends here, as in cmdfermeture.
-            Timer_manuel.Enabled = False
-            SerialPort1.RtsEnable = False
-            SerialPort1.Close()
             SerialPort1.PortName = cmbport.Text
             SerialPort1.Open()
             ' Raises RTS and starts the first series whose quantity and duration are both above
